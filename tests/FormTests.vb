@@ -1,9 +1,3 @@
-Imports System.Globalization
-Imports System.Threading
-Imports System.Windows.Forms
-Imports DrawStar
-Imports Xunit
-
 ' The forms share My.Settings and the DrawStar1 module, so their tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
