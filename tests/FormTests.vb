@@ -9,6 +9,7 @@ Public Class FormTests
             frm.Close()
         Next
     End Sub
+
     Private ReadOnly Property StartScreen As StarUp_frm
         Get
             Return Global.DrawStar.My.MyProject.Forms.StarUp_frm
