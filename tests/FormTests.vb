@@ -61,16 +61,16 @@ Public Class FormTests
         ' Typed text is matched when the box loses focus; text that matches no entry keeps the last ProgID.
         box.Text = "CorelDraw X3"
         DrawStar1.CorelVer = ""
-        LoseFocus(box)
+        LoseFocus(frm)
         Assert.Equal("CorelDRAW.Application.13", DrawStar1.CorelVer)
         box.Text = "CorelDraw 9"
-        LoseFocus(box)
+        LoseFocus(frm)
         Assert.Equal("CorelDRAW.Application.13", DrawStar1.CorelVer)
     End Sub
 
-    Private Sub LoseFocus(ByVal box As ComboBox)
-        box.Focus()
-        DirectCast(box.FindForm(), frmBase).Button1.Focus()
+    Private Sub LoseFocus(ByVal frm As frmBase)
+        frm.Comb_CorelVer.Focus()
+        frm.Button1.Focus()
     End Sub
 
     <Fact>
