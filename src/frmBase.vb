@@ -16,8 +16,6 @@ Public Class frmBase
     ''' reappears and the version text is saved for the next load.
     ''' </summary>
     Private Sub frmbase_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         StarUp_frm.Show()
         My.Settings.CorelVer = Comb_CorelVer.Text
         My.Settings.Save()
