@@ -65,10 +65,10 @@ Public Class frmBase
             bInitFlage = value
         End Set
     End Property
-    Private Sub ComboBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.Click
+    Private Sub Comb_CorelVer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.Click
     End Sub
 
-    Private Sub ComboBox1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.LostFocus
+    Private Sub Comb_CorelVer_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.LostFocus
         Select Case Comb_CorelVer.Text
             Case "CorelDraw 12"
                 DrawStar1.CorelVer = "CorelDRAW.Application.12"
@@ -79,7 +79,7 @@ Public Class frmBase
         End Select
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.SelectedIndexChanged
+    Private Sub Comb_CorelVer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Comb_CorelVer.SelectedIndexChanged
         ' Same mapping as the LostFocus handler, so both picking from the list and typing a name
         ' set DrawStar1.CorelVer. Text that matches no case leaves the previous value.
         Select Case Comb_CorelVer.Text
@@ -92,17 +92,17 @@ Public Class frmBase
         End Select
     End Sub
 
-    Private Sub RadioButtonA4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA4A.CheckedChanged
+    Private Sub RadioButtonA4A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA4A.CheckedChanged
         ' Fires on both check and uncheck, so the depth box is editable only while RadioButtonA4A
         ' is selected.
         Tex_PaperDepthA.Enabled = RadioButtonA4A.Checked
     End Sub
 
-    Private Sub RadioButtonA2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA2A.CheckedChanged
+    Private Sub RadioButtonA2A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA2A.CheckedChanged
 
     End Sub
 
-    Private Sub RadioButtonA3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA3A.CheckedChanged
+    Private Sub RadioButtonA3A_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonA3A.CheckedChanged
 
     End Sub
 End Class
