@@ -55,7 +55,7 @@ Partial Class frmBase
         Me.Button2.BackgroundImage = Nothing
         Me.Button2.FlatAppearance.BorderColor = System.Drawing.Color.White
         Me.Button2.FlatAppearance.BorderSize = 2
-        Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(255, 192, 192)
         Me.Button2.Font = Nothing
         Me.Button2.Name = "Button2"
         Me.Button2.UseVisualStyleBackColor = True
@@ -257,7 +257,7 @@ Partial Class frmBase
         Me.AccessibleName = Nothing
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(239, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.FromArgb(239, 239, 239)
         Me.BackgroundImage = Nothing
         Me.Controls.Add(Me.Lab_PictureSoftWare)
         Me.Controls.Add(Me.Comb_CorelVer)
