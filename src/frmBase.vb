@@ -42,12 +42,12 @@ Public Class frmBase
     End Sub
 
     Public Sub New()
-        ' This call is required by the Windows Form Designer.
         If LanguageID <> "" Then
             ' Must run before InitializeComponent, since ApplyResources loads control text and
             ' layout for the current UI culture. An empty LanguageID keeps the system culture.
             Thread.CurrentThread.CurrentUICulture = New CultureInfo(LanguageID)
         End If
+        ' This call is required by the Windows Form Designer.
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
